@@ -71,7 +71,6 @@ Public Class UserControl1Tests
         Assert.Equal({"ZATVH.ICO", "ZATVORC.ICO", "OTVORH.ICO", "OTVORV.ICO", "ZATVORH.ICO", "KOHUTPNE.ICO", "KOHUTMNE.ICO",
                       "CENET.ICO", "VENTILNE.ICO", "ETNET1.ICO", "ZATVV.ICO", "ARW02DN.ICO", "ARW02UP.ICO"},
                      panel.ImageList1.Images.Keys.Cast(Of String)())
-        Assert.Equal(13, panel.ImageList1.Images.Count)
     End Sub
 
 End Class

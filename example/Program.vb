@@ -2,8 +2,9 @@
 Module Program
 
     Sub Main()
-        Dim form As New Form With {.ClientSize = New Size(1098, 574), .Text = "UserControl1"}
-        form.Controls.Add(New ControlComponent3Brinetor.UserControl1())
+        Dim panel As New ControlComponent3Brinetor.UserControl1()
+        Dim form As New Form With {.ClientSize = panel.Size, .Text = "UserControl1"}
+        form.Controls.Add(panel)
         Application.Run(form)
     End Sub
 

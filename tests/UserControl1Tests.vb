@@ -42,14 +42,16 @@ Public Class UserControl1Tests
     Public Sub PipeworkIsDrawnWhereTheDesignerPutsIt()
         Dim panel As UserControl1 = Hosted()
         Dim picture As Bitmap = Painted(panel.ShapeContainer1)
+        'The designer sizes the container 1098 x 574; the font scales it, its shapes and the controls alike.
+        Dim x As Double = panel.ShapeContainer1.Width / 1098, y As Double = panel.ShapeContainer1.Height / 574
         'LineShape74 runs from 528,363 to 338,363, 6 wide.
-        Assert.Equal(Color.Gray.ToArgb(), picture.GetPixel(433, 363).ToArgb())
+        Assert.Equal(Color.Gray.ToArgb(), picture.GetPixel(CInt(433 * x), CInt(363 * y)).ToArgb())
         'OvalShape13 is filled solid with DarkGray.
-        Assert.Equal(Color.DarkGray.ToArgb(), picture.GetPixel(160, 422).ToArgb())
-        'RectangleShape2 is opaque blue.
-        Assert.Equal(Color.Blue.ToArgb(), picture.GetPixel(548, 470).ToArgb())
+        Assert.Equal(Color.DarkGray.ToArgb(), picture.GetPixel(CInt(160 * x), CInt(422 * y)).ToArgb())
+        'RectangleShape2 (488,371, 120 x 199) is opaque blue up to its far corner.
+        Assert.Equal(Color.Blue.ToArgb(), picture.GetPixel(CInt(600 * x), CInt(562 * y)).ToArgb())
         'RectangleShape1 is hidden: its area keeps the container's back colour.
-        Assert.Equal(panel.ShapeContainer1.BackColor.ToArgb(), picture.GetPixel(133, 113).ToArgb())
+        Assert.Equal(panel.ShapeContainer1.BackColor.ToArgb(), picture.GetPixel(CInt(133 * x), CInt(113 * y)).ToArgb())
     End Sub
 
     <Fact>
